@@ -1,0 +1,42 @@
+''' <summary>
+''' Starts the main window as the program does, and answers the dialogs it opens.
+''' </summary>
+Module modDialogs
+    ''' <summary>
+    ''' A new main window, shown so that its Load runs, as the program's start does.
+    ''' </summary>
+    Public Function StartMain() As frmMain
+        CS2.NET.My.MyProject.Forms.frmMain = Nothing
+        Dim frm As frmMain = CS2.NET.My.MyProject.Forms.frmMain
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' Calls subOpen, which opens a modal dialog, and while it runs gives each step in turn the
+    ''' form in front. A step returns False when that form is not yet the one it wants.
+    ''' </summary>
+    Public Sub WhileModal(ByVal subOpen As Action, ByVal ParamArray aSteps() As Func(Of Form, Boolean))
+        Dim intNext As Integer = 0
+        Dim intTicks As Integer = 0
+        Using tmr As New Timer()
+            tmr.Interval = 50
+            AddHandler tmr.Tick, Sub()
+                                     intTicks += 1
+                                     Dim frm As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                     If intTicks > 200 Then
+                                         ' A dialog that the steps never close would hang the run.
+                                         If Not TypeOf frm Is frmMain Then frm.Close()
+                                     ElseIf intNext < aSteps.Length Then
+                                         Dim intStep As Integer = intNext
+                                         intNext += 1
+                                         If Not aSteps(intStep)(frm) Then intNext = intStep
+                                     End If
+                                 End Sub
+            tmr.Start()
+            subOpen()
+        End Using
+        Assert.Equal(aSteps.Length, intNext)
+    End Sub
+End Module
