@@ -21,6 +21,9 @@ Public Class frmEditArray
     Private Sub frmEditArray_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Populate data set and data grid view for the selected input type.
 
+        ' Under Mono the grid drops rows that arrive while its new-entry row is its only row, so
+        ' that row is held back until the table is filled.
+        DataGridView1.AllowUserToAddRows = False
         DataSetArray.Tables(0).Clear()
         Dim iLoop As Int32
         Dim rowCurrent As DataRow
@@ -68,6 +71,7 @@ Public Class frmEditArray
                 DataGridView1.Columns(1).HeaderText = "e"
 
         End Select
+        DataGridView1.AllowUserToAddRows = True
         ' Header clicks do not sort, so rows are reordered only when OK is pressed.
         DataGridView1.Columns(0).SortMode = DataGridViewColumnSortMode.Programmatic
 
@@ -135,7 +139,8 @@ Public Class frmEditArray
             ' The last grid row is the new-entry row, which is never removed; with several rows
             ' selected only the first is deleted.
             If DataGridView1.SelectedRows(0).Index <> DataGridView1.Rows.Count - 1 Then
-                DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
+                ' Removed through the binding, so the pair leaves the table too, as OK counts it.
+                BindingContext(DataSetArray, "TableArray").RemoveAt(DataGridView1.SelectedRows(0).Index)
             End If
         End If
     End Sub

@@ -16,4 +16,15 @@ Public Class frmMain
         gcInput.TListEvsH = New Double(mintArraySize) {}
         gcInput.PopulateTV()
     End Sub
+
+    Private Sub TreeView1_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseDoubleClick
+        ' A pair node opens the curve of the root node above it.
+        Dim tnRoot As TreeNode = e.Node
+        If tnRoot.Parent IsNot Nothing Then tnRoot = tnRoot.Parent
+        gsNodeName = tnRoot.Name
+        ' A new dialog each time: under Mono a reopened grid keeps a current cell that no longer exists.
+        Using frmEdit As New frmEditArray
+            frmEdit.ShowDialog()
+        End Using
+    End Sub
 End Class

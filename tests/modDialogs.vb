@@ -14,6 +14,14 @@ Module modDialogs
     End Function
 
     ''' <summary>
+    ''' Double-clicks a node of the main window's tree, as TreeView raises it.
+    ''' </summary>
+    Public Sub DoubleClickNode(ByVal tn As TreeNode)
+        GetType(TreeView).GetMethod("OnNodeMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(tn.TreeView, New Object() {New TreeNodeMouseClickEventArgs(tn, MouseButtons.Left, 2, 0, 0)})
+    End Sub
+
+    ''' <summary>
     ''' Calls subOpen, which opens a modal dialog, and while it runs gives each step in turn the
     ''' form in front. A step returns False when that form is not yet the one it wants.
     ''' </summary>
