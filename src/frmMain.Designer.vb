@@ -25,6 +25,8 @@ Partial Class frmMain
         Dim TreeNode1 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("e versus p")
         Dim TreeNode2 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("e versus k")
         Dim TreeNode3 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("h versus e")
+        Dim TreeNode4 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("e versus h at T")
+        Dim TreeNode5 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("e versus h at U (%)")
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.InputToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddSnapShotToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -87,7 +89,11 @@ Partial Class frmMain
         TreeNode2.Text = "e versus k"
         TreeNode3.Name = "h_versus_e"
         TreeNode3.Text = "h versus e"
-        Me.TreeView1.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode1, TreeNode2, TreeNode3})
+        TreeNode4.Name = "EvsHatT"
+        TreeNode4.Text = "e versus h at T"
+        TreeNode5.Name = "EvsHatU"
+        TreeNode5.Text = "e versus h at U (%)"
+        Me.TreeView1.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode1, TreeNode2, TreeNode3, TreeNode4, TreeNode5})
         Me.TreeView1.Size = New System.Drawing.Size(392, 450)
         Me.TreeView1.TabIndex = 1
         '

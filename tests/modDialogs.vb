@@ -22,24 +22,43 @@ Module modDialogs
     End Sub
 
     ''' <summary>
+    ''' Presses a key in a control, as its KeyPress handlers see it.
+    ''' </summary>
+    Public Sub PressKey(ByVal ctl As Control, ByVal chKey As Char)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(ctl, New Object() {New KeyPressEventArgs(chKey)})
+    End Sub
+
+    ''' <summary>
     ''' Calls subOpen, which opens a modal dialog, and while it runs gives each step in turn the
     ''' form in front. A step returns False when that form is not yet the one it wants.
     ''' </summary>
     Public Sub WhileModal(ByVal subOpen As Action, ByVal ParamArray aSteps() As Func(Of Form, Boolean))
         Dim intNext As Integer = 0
         Dim intTicks As Integer = 0
+        Dim bPosted As Boolean = False
         Using tmr As New Timer()
             tmr.Interval = 50
             AddHandler tmr.Tick, Sub()
                                      intTicks += 1
-                                     Dim frm As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                     ' The form in front: the last one opened that is still shown.
+                                     Dim frm As Form = Nothing
+                                     For Each frmOpen As Form In Application.OpenForms
+                                         If frmOpen.Visible Then frm = frmOpen
+                                     Next
                                      If intTicks > 200 Then
                                          ' A dialog that the steps never close would hang the run.
                                          If Not TypeOf frm Is frmMain Then frm.Close()
-                                     ElseIf intNext < aSteps.Length Then
-                                         Dim intStep As Integer = intNext
-                                         intNext += 1
-                                         If Not aSteps(intStep)(frm) Then intNext = intStep
+                                     ElseIf intNext < aSteps.Length And Not bPosted Then
+                                         ' Posted, not run here: a step that opens a message box
+                                         ' blocks, and Mono fires no tick while one is running.
+                                         bPosted = True
+                                         frm.BeginInvoke(New MethodInvoker(Sub()
+                                                                               bPosted = False
+                                                                               Dim intStep As Integer = intNext
+                                                                               intNext += 1
+                                                                               If Not aSteps(intStep)(frm) Then intNext = intStep
+                                                                           End Sub))
                                      End If
                                  End Sub
             tmr.Start()
