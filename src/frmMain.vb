@@ -77,4 +77,12 @@ Public Class frmMain
         Next
         TreeView1.ExpandAll()
     End Sub
+
+    Private Sub TimeFactorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeFactorToolStripMenuItem.Click
+        frmTimeFactor.ShowDialog()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        frmAbout.ShowDialog()
+    End Sub
 End Class
