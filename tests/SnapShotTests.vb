@@ -19,6 +19,15 @@ Public Class SnapShotTests
         WhileModal(Sub() mfrmMain.AddSnapShotToolStripMenuItem.PerformClick(), Enter(sText, bIsT))
     End Sub
 
+    Private Sub DeleteRequest(ByVal tn As TreeNode)
+        WhileModal(Sub() DoubleClickNode(tn), _
+                   Function(frm As Form)
+                       If Not TypeOf frm Is frmEditSnapShot Then Return False
+                       CType(frm, frmEditSnapShot).Delete_Button.PerformClick()
+                       Return True
+                   End Function)
+    End Sub
+
     Private Function Requests(ByVal sKey As String) As String
         Dim sList As String = ""
         For Each tn As TreeNode In mfrmMain.TreeView1.Nodes(sKey).Nodes
@@ -42,12 +51,7 @@ Public Class SnapShotTests
                        Return Enter("0.7")(frm)
                    End Function)
         Assert.Contains("0.5", sMessage)
-        WhileModal(Sub() DoubleClickNode(mfrmMain.TreeView1.Nodes("EvsHatT").Nodes(0)), _
-                   Function(frm As Form)
-                       If Not TypeOf frm Is frmEditSnapShot Then Return False
-                       CType(frm, frmEditSnapShot).Delete_Button.PerformClick()
-                       Return True
-                   End Function)
+        DeleteRequest(mfrmMain.TreeView1.Nodes("EvsHatT").Nodes(0))
         Assert.Equal(1, gcInput.NumEvsHatT)
         Assert.Equal(0.7, gcInput.TListEvsH(1))
         Assert.Equal("0.7", Requests("EvsHatT"))
@@ -59,12 +63,7 @@ Public Class SnapShotTests
         AddRequest("10", False)
         AddRequest("20", False)
         AddRequest("30", False)
-        WhileModal(Sub() DoubleClickNode(mfrmMain.TreeView1.Nodes("EvsHatU").Nodes(1)), _
-                   Function(frm As Form)
-                       If Not TypeOf frm Is frmEditSnapShot Then Return False
-                       CType(frm, frmEditSnapShot).Delete_Button.PerformClick()
-                       Return True
-                   End Function)
+        DeleteRequest(mfrmMain.TreeView1.Nodes("EvsHatU").Nodes(1))
         Assert.Equal(2, gcInput.NumEvsHatU)
         Assert.Equal("10 30", Requests("EvsHatU"))
         Assert.Equal(0, gcInput.NumEvsHatT)
