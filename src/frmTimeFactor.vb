@@ -148,19 +148,20 @@ Public Class frmTimeFactor
         End If
     End Sub
 
-    Private Sub cbPermeabilityUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPermeabilityUnits.TextChanged
+    ' Under Mono a pick from a drop-down list raises SelectedIndexChanged but no TextChanged.
+    Private Sub cbPermeabilityUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPermeabilityUnits.TextChanged, cbPermeabilityUnits.SelectedIndexChanged
         If CalcTimeFactor() Then
             tbTimeFactor.Text = Format(mdblTimeFactor, "Scientific")
         End If
     End Sub
 
-    Private Sub cbThicknessUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbThicknessUnits.TextChanged
+    Private Sub cbThicknessUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbThicknessUnits.TextChanged, cbThicknessUnits.SelectedIndexChanged
         If CalcTimeFactor() Then
             tbTimeFactor.Text = Format(mdblTimeFactor, "Scientific")
         End If
     End Sub
 
-    Private Sub cbTimeFactorUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbTimeFactorUnits.TextChanged
+    Private Sub cbTimeFactorUnits_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbTimeFactorUnits.TextChanged, cbTimeFactorUnits.SelectedIndexChanged
         If CalcTimeFactor() Then
             tbTimeFactor.Text = Format(mdblTimeFactor, "Scientific")
         End If

@@ -29,12 +29,13 @@ Public Class TimeFactorTests
 
     Private Shared Sub Fill(ByVal frmTF As frmTimeFactor, ByVal sThickness As String, ByVal sThicknessUnits As String, _
                             ByVal sPermeability As String, ByVal sPermeabilityUnits As String, ByVal sUnits As String)
+        ' The units are picked last, as a user may do, so that the factor must follow the picks.
         frmTF.rbDimensionedTime.Checked = True
+        frmTF.tbThickness.Text = sThickness
+        frmTF.tbPermeability.Text = sPermeability
         frmTF.cbThicknessUnits.SelectedItem = sThicknessUnits
         frmTF.cbPermeabilityUnits.SelectedItem = sPermeabilityUnits
         frmTF.cbTimeFactorUnits.SelectedItem = sUnits
-        frmTF.tbPermeability.Text = sPermeability
-        frmTF.tbThickness.Text = sThickness
     End Sub
 
     <Fact()> _
