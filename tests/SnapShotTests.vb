@@ -71,26 +71,7 @@ Public Class SnapShotTests
 
     <Fact()> _
     Public Sub AnEntryThatIsNotANumberIsRefusedAndTheDialogStaysOpen()
-        Dim bStillOpen As Boolean = False
-        Dim frmMessage As Form = Nothing
-        WhileModal(Sub() mfrmMain.AddSnapShotToolStripMenuItem.PerformClick(), _
-                   Enter("abc"), _
-                   Function(frm As Form)
-                       ' The message box in front of the dialog.
-                       If TypeOf frm Is frmAddSnapShot Or TypeOf frm Is frmMain Then Return False
-                       frmMessage = frm
-                       frm.Close()
-                       Return True
-                   End Function, _
-                   Function(frm As Form)
-                       If Not TypeOf frm Is frmAddSnapShot Then Return False
-                       bStillOpen = frm.Visible
-                       CType(frm, frmAddSnapShot).Cancel_Button.PerformClick()
-                       Return True
-                   End Function)
-        ' Disposed here, not by Mono's finalizer at exit, which fails once GDI+ is shut down.
-        frmMessage.Dispose()
-        Assert.True(bStillOpen)
+        Assert.True(StaysOpenAfterMessage(Sub() mfrmMain.AddSnapShotToolStripMenuItem.PerformClick(), Enter("abc")))
         Assert.Equal(0, gcInput.NumEvsHatT + gcInput.NumEvsHatU)
         Assert.Equal("", Requests("EvsHatT"))
     End Sub

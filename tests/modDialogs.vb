@@ -66,4 +66,35 @@ Module modDialogs
         End Using
         Assert.Equal(aSteps.Length, intNext)
     End Sub
+
+    ''' <summary>
+    ''' Opens a dialog with subOpen, where stepRefused makes an entry that a message box refuses;
+    ''' closes the message box, then cancels the dialog. Returns whether the dialog was still open.
+    ''' </summary>
+    Public Function StaysOpenAfterMessage(ByVal subOpen As Action, ByVal stepRefused As Func(Of Form, Boolean)) As Boolean
+        Dim frmDialog As Form = Nothing
+        Dim bStillOpen As Boolean = False
+        Dim frmMessage As Form = Nothing
+        WhileModal(subOpen, _
+                   Function(frm As Form)
+                       frmDialog = frm
+                       Return stepRefused(frm)
+                   End Function, _
+                   Function(frm As Form)
+                       ' The message box in front of the dialog.
+                       If frm Is frmDialog Or TypeOf frm Is frmMain Then Return False
+                       frmMessage = frm
+                       frm.Close()
+                       Return True
+                   End Function, _
+                   Function(frm As Form)
+                       If frm IsNot frmDialog Then Return False
+                       bStillOpen = frm.Visible
+                       CType(frm.Controls.Find("Cancel_Button", True)(0), Button).PerformClick()
+                       Return True
+                   End Function)
+        ' Disposed here, not by Mono's finalizer at exit, which fails once GDI+ is shut down.
+        frmMessage.Dispose()
+        Return bStillOpen
+    End Function
 End Module
