@@ -21,9 +21,6 @@ Public Class frmEditArray
     Private Sub frmEditArray_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Populate data set and data grid view for the selected input type.
 
-        ' Under Mono the grid drops rows that arrive while its new-entry row is its only row, so
-        ' that row is held back until the table is filled.
-        DataGridView1.AllowUserToAddRows = False
         DataSetArray.Tables(0).Clear()
         Dim iLoop As Int32
         Dim rowCurrent As DataRow
@@ -71,7 +68,15 @@ Public Class frmEditArray
                 DataGridView1.Columns(1).HeaderText = "e"
 
         End Select
-        DataGridView1.AllowUserToAddRows = True
+        ' The grid is not bound to the table (under Mono a bound grid fails on its new-entry row),
+        ' so it gets a copy of the table's rows. Clear drops the empty row that Mono's grid has
+        ' already committed, and keeps the new-entry row.
+        DataGridView1.Rows.Clear()
+        For Each rowCurrent In DataSetArray.Tables(0).Rows
+            DataGridView1.Rows.Add(rowCurrent.ItemArray)
+        Next
+        ' Mono opened the first cell's editor before its value came, so it is shown again.
+        DataGridView1.RefreshEdit()
         ' Header clicks do not sort, so rows are reordered only when OK is pressed.
         DataGridView1.Columns(0).SortMode = DataGridViewColumnSortMode.Programmatic
 
@@ -79,21 +84,34 @@ Public Class frmEditArray
 
     Private Sub OK_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
+        ' The grid's pairs, every row but the new-entry row, go back into the data set, which
+        ' refuses an x value that is empty or not a number, and any y value that is not a number.
+        Dim rowGrid As DataGridViewRow
+        DataGridView1.EndEdit()
+        DataSetArray.Tables(0).Clear()
+        Try
+            For Each rowGrid In DataGridView1.Rows
+                If Not rowGrid.IsNewRow Then DataSetArray.Tables(0).Rows.Add(rowGrid.Cells(0).Value, rowGrid.Cells(1).Value)
+            Next
+        Catch ex As Exception
+            ' Nothing is stored and the dialog stays open, so the pair can be corrected.
+            MsgBox(ex.Message & vbCrLf & "Please Cancel or Try again", MsgBoxStyle.Exclamation, "CS2 Input")
+            Exit Sub
+        End Try
+
         ' Sort the data set by the x values (column 0).
-        Dim dir As ComponentModel.ListSortDirection = ComponentModel.ListSortDirection.Descending
         ' Sorting descending by column 0 fixes the order copied into the arrays, e.g. e of 0.8,
         ' 1.2, 1.0 becomes 1.2, 1.0, 0.8.
-        DataGridView1.Sort(DataGridView1.Columns(0), dir)
-        DataGridView1.Refresh()
+        DataSetArray.Tables(0).DefaultView.Sort = "Column1 DESC"
 
-        ' Copy sorted datagridview data to gc.input arrays.
-        Dim rowCurrent As DataGridViewRow
+        ' Copy sorted data set rows to gc.input arrays.
+        Dim rowCurrent As DataRowView
         Dim iCount As Int32 = 0
         ' The arrays are not resized, so every row copied here must fit within their bounds.
-        For Each rowCurrent In DataGridView1.Rows
+        For Each rowCurrent In DataSetArray.Tables(0).DefaultView
             iCount = iCount + 1
-            maEditArray1(iCount) = CDbl(rowCurrent.Cells(0).Value)
-            maEditArray2(iCount) = CDbl(rowCurrent.Cells(1).Value)
+            maEditArray1(iCount) = CDbl(rowCurrent(0))
+            maEditArray2(iCount) = CDbl(rowCurrent(1))
         Next
 
         ' Update the number of data points.
@@ -139,8 +157,7 @@ Public Class frmEditArray
             ' The last grid row is the new-entry row, which is never removed; with several rows
             ' selected only the first is deleted.
             If DataGridView1.SelectedRows(0).Index <> DataGridView1.Rows.Count - 1 Then
-                ' Removed through the binding, so the pair leaves the table too, as OK counts it.
-                BindingContext(DataSetArray, "TableArray").RemoveAt(DataGridView1.SelectedRows(0).Index)
+                DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
             End If
         End If
     End Sub

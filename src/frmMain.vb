@@ -1,6 +1,6 @@
 Public Class frmMain
-    ' Slots in each input array. The arrays are used from slot 1, and frmEditArray's OK writes its
-    ' new-entry row one slot past the count, so a curve holds at most mintArraySize - 1 pairs.
+    ' Slots in each input array. The arrays are used from slot 1, so a curve holds at most
+    ' mintArraySize pairs.
     Private Const mintArraySize As Integer = 100
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
