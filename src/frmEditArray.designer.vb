@@ -105,6 +105,7 @@ Partial Class frmEditArray
         '
         'DataColumn2
         '
+        Me.DataColumn2.AllowDBNull = False
         Me.DataColumn2.ColumnName = "Column2"
         Me.DataColumn2.DataType = GetType(Decimal)
         '

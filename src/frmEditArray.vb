@@ -34,8 +34,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numEvsP
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CSng(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CSng(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
+                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "e"
@@ -47,8 +47,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numEvsK
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CSng(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CSng(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
+                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "e"
@@ -60,8 +60,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numHvsE
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CSng(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CSng(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
+                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "h"
@@ -85,7 +85,7 @@ Public Class frmEditArray
     Private Sub OK_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         ' The grid's pairs, every row but the new-entry row, go back into the data set, which
-        ' refuses an x value that is empty or not a number, and any y value that is not a number.
+        ' refuses a value that is empty or not a number.
         Dim rowGrid As DataGridViewRow
         DataGridView1.EndEdit()
         DataSetArray.Tables(0).Clear()

@@ -44,12 +44,14 @@ Public Class EditArrayTests
 
     <Fact()> _
     Public Sub OkStoresThePairsSortedDescending()
+        ' Every digit is kept, not only those a Single holds.
+        gcInput.kb(2) = 12.3456789
         EditCurve(mfrmMain.TreeView1.Nodes("e_versus_k"), "OK_Button")
         Assert.Equal(3, gcInput.numEvsK)
         Assert.Equal(New Double() {1.2, 1.0, 0.8}, New Double() {gcInput.eb(1), gcInput.eb(2), gcInput.eb(3)})
-        Assert.Equal(New Double() {12, 10, 8}, New Double() {gcInput.kb(1), gcInput.kb(2), gcInput.kb(3)})
+        Assert.Equal(New Double() {12.3456789, 10, 8}, New Double() {gcInput.kb(1), gcInput.kb(2), gcInput.kb(3)})
         Dim tnCurve As TreeNode = mfrmMain.TreeView1.Nodes("e_versus_k")
-        Assert.Equal("1.200000  12.000000", tnCurve.Nodes(0).Text)
+        Assert.Equal("1.200000  12.345679", tnCurve.Nodes(0).Text)
         Assert.Equal("0.800000  8.000000", tnCurve.Nodes(2).Text)
     End Sub
 
@@ -83,9 +85,11 @@ Public Class EditArrayTests
     End Sub
 
     <Fact()> _
-    Public Sub AnEThatIsNotANumberIsRefusedAndNothingIsStored()
+    Public Sub AnEThatIsNotANumberOrAnEmptyKIsRefusedAndNothingIsStored()
         Assert.True(StaysOpenAfterMessage(Sub() DoubleClickNode(mfrmMain.TreeView1.Nodes("e_versus_k")), _
                                           Edit("OK_Button", -1, New String() {"abc", "5"})))
+        Assert.True(StaysOpenAfterMessage(Sub() DoubleClickNode(mfrmMain.TreeView1.Nodes("e_versus_k")), _
+                                          Edit("OK_Button", -1, New String() {"5"})))
         Assert.Equal(3, gcInput.numEvsK)
         Assert.Equal(New Double() {0.8, 1.2, 1.0}, New Double() {gcInput.eb(1), gcInput.eb(2), gcInput.eb(3)})
         Assert.Equal(New Double() {8, 12, 10}, New Double() {gcInput.kb(1), gcInput.kb(2), gcInput.kb(3)})
