@@ -83,6 +83,9 @@ Public Class frmMain
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        frmAbout.ShowDialog()
+        ' A new dialog each time, as its Load adds the version to the title it was given.
+        Using frmShown As New frmAbout
+            frmShown.ShowDialog()
+        End Using
     End Sub
 End Class

@@ -70,18 +70,21 @@ Public Class TimeFactorTests
     Public Sub AboutShowsTheVersionAndSwapsTheLogo()
         Dim sTitle As String = ""
         Dim bSwapped As Boolean
-        WhileModal(Sub() mfrmMain.AboutToolStripMenuItem.PerformClick(), _
-                   Function(frm As Form)
-                       Dim frmA As frmAbout = TryCast(frm, frmAbout)
-                       If frmA Is Nothing Then Return False
-                       sTitle = frmA.Text
-                       GetType(Control).GetMethod("OnMouseHover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                           .Invoke(frmA.PictureHHS, New Object() {EventArgs.Empty})
-                       bSwapped = frmA.PictureHHSwith.Visible And Not frmA.PictureHHS.Visible
-                       frmA.cmdClose.PerformClick()
-                       Return True
-                   End Function)
-        Assert.Equal("CS2 .NET v" & Application.ProductVersion, sTitle)
-        Assert.True(bSwapped)
+        ' Opened twice, as a second opening must show the version once too.
+        For intI As Integer = 1 To 2
+            WhileModal(Sub() mfrmMain.AboutToolStripMenuItem.PerformClick(), _
+                       Function(frm As Form)
+                           Dim frmA As frmAbout = TryCast(frm, frmAbout)
+                           If frmA Is Nothing Then Return False
+                           sTitle = frmA.Text
+                           GetType(Control).GetMethod("OnMouseHover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                               .Invoke(frmA.PictureHHS, New Object() {EventArgs.Empty})
+                           bSwapped = frmA.PictureHHSwith.Visible And Not frmA.PictureHHS.Visible
+                           frmA.cmdClose.PerformClick()
+                           Return True
+                       End Function)
+            Assert.Equal("CS2 .NET v" & Application.ProductVersion, sTitle)
+            Assert.True(bSwapped)
+        Next
     End Sub
 End Class
