@@ -42,7 +42,7 @@ Public Class frmAddSnapShot
     Private Sub txtSnapShotRequest_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSnapShotRequest.KeyPress
         ' Enter submits through OK, so the same check runs; while OK is still disabled,
         ' PerformClick raises no Click.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Me.OK_Button.PerformClick()
         Else
             ' Any other key, Backspace included, enables OK; a box emptied again is caught by the

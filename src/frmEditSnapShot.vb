@@ -6,7 +6,7 @@ Public Class frmEditSnapShot
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            MsgBox("""" & txtSnapShotRequest.Text & """ not a valid number" + ControlChars.CrLf & "Please Cancel or Try again", 48, "CS2 Input")
+            MsgBox("""" & txtSnapShotRequest.Text & """ not a valid number" + ControlChars.CrLf & "Please Cancel or Try again", MsgBoxStyle.Exclamation, "CS2 Input")
             txtSnapShotRequest.Focus()
         End If
     End Sub
@@ -16,7 +16,7 @@ Public Class frmEditSnapShot
         Me.Close()
     End Sub
 
-    Private Sub frmAddSnapShot_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditSnapShot_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reset so a cancelled dialog leaves 0 rather than an earlier value.
         gdblAddSnapShot = 0
         TextBoxLabel.Text = gsMessage
