@@ -8,9 +8,9 @@ Public Class clsInput
 
 
     Private sTitle As String
-    Private intRo As Integer
-    Private intRm As Integer
-    Private intRn As Integer
+    Private intNumHvsE As Integer
+    Private intNumEvsP As Integer
+    Private intNumEvsK As Integer
     Private intNumLayers As Integer
     Private aEH As Array
     Private aESH As Array
@@ -27,8 +27,8 @@ Public Class clsInput
     Private bTopDrained As Boolean
     Private bBottomDrained As Boolean
     Private dblTFinal As Double
-    Private dblUavgFinalQ As Double
-    Private intKoutOutput As Integer
+    Private dblUavgFinal As Double
+    Private intKountOutput As Integer
     Private aUListEvsH As Array
     Private aTListEvsH As Array
     Private intNumEvsHatU As Integer
@@ -107,31 +107,28 @@ Public Class clsInput
             sTitle = Value
         End Set
     End Property
-    ''' <summary>
-    ''' Backed by intRn, not by a field named after the curve.
-    ''' </summary>
     Public Property numEvsK() As Integer
         Get
-            Return intRn
+            Return intNumEvsK
         End Get
         Set(ByVal Value As Integer)
-            intRn = Value
+            intNumEvsK = Value
         End Set
     End Property
     Public Property numHvsE() As Integer
         Get
-            Return intRo
+            Return intNumHvsE
         End Get
         Set(ByVal Value As Integer)
-            intRo = Value
+            intNumHvsE = Value
         End Set
     End Property
     Public Property numEvsP() As Integer
         Get
-            Return intRm
+            Return intNumEvsP
         End Get
         Set(ByVal Value As Integer)
-            intRm = Value
+            intNumEvsP = Value
         End Set
     End Property
     Public Property NumEvsHatU() As Integer
@@ -224,18 +221,18 @@ Public Class clsInput
     End Property
     Public Property UavgFinal() As Double
         Get
-            Return dblUavgFinalQ
+            Return dblUavgFinal
         End Get
         Set(ByVal Value As Double)
-            dblUavgFinalQ = Value
+            dblUavgFinal = Value
         End Set
     End Property
     Public Property KountOutput() As Integer
         Get
-            Return intKoutOutput
+            Return intKountOutput
         End Get
         Set(ByVal Value As Integer)
-            intKoutOutput = Value
+            intKountOutput = Value
         End Set
     End Property
     ''' <summary>
@@ -244,28 +241,26 @@ Public Class clsInput
     ''' </summary>
     Public Sub PopulateTV()
         Dim intI As Integer
-        Dim TN As New TreeNode
         'Populate Tree View ePvsp
         frmMain.TreeView1.SelectedNode = frmMain.TreeView1.Nodes("e_versus_p")
         ' Clearing first keeps repeated calls from stacking duplicate points.
         frmMain.TreeView1.SelectedNode.Nodes.Clear()
-        ' Pairs eh with Esh, counted by numEvsP, which is stored in intRm. Each row shows both
-        ' values to six decimals in the current culture, e.g. 0.5 and 12 give "0.500000
-        ' 12.000000".
+        ' Pairs eh with Esh, counted by numEvsP. Each row shows both values to six decimals in the
+        ' current culture, e.g. 0.5 and 12 give "0.500000  12.000000".
         For intI = 1 To numEvsP
             frmMain.TreeView1.SelectedNode.Nodes.Add(New TreeNode(Format(aEH(intI), "0.000000") & "  " & Format(aESH(intI), "0.000000")))
         Next
         'Populate Tree View evsk
         frmMain.TreeView1.SelectedNode = frmMain.TreeView1.Nodes("e_versus_k")
         frmMain.TreeView1.SelectedNode.Nodes.Clear()
-        ' Pairs eb with kb, counted by numEvsK, which is stored in intRn.
+        ' Pairs eb with kb, counted by numEvsK.
         For intI = 1 To numEvsK
             frmMain.TreeView1.SelectedNode.Nodes.Add(New TreeNode(Format(aEB(intI), "0.000000") & "  " & Format(aKB(intI), "0.000000")))
         Next
         'Populate Tree View hvse
         frmMain.TreeView1.SelectedNode = frmMain.TreeView1.Nodes("h_versus_e")
         frmMain.TreeView1.SelectedNode.Nodes.Clear()
-        ' Pairs e0 with l, counted by numHvsE, which is stored in intRo.
+        ' Pairs e0 with l, counted by numHvsE.
         For intI = 1 To numHvsE
             frmMain.TreeView1.SelectedNode.Nodes.Add(New TreeNode(Format(aE0(intI), "0.000000") & "  " & Format(aL(intI), "0.000000")))
         Next
@@ -296,7 +291,7 @@ Public Class clsInput
         sTitle = "No Title Yet"
         bDataModified = False
         ' Starts at 1.
-        intKoutOutput = 1
+        intKountOutput = 1
         intNumEvsHatU = 0
         intNumEvsHatT = 0
     End Sub
