@@ -8,7 +8,6 @@ Public Class frmAbout
     Private Sub LinkLabelTCW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'Open programmer's webpage...
         On Error Resume Next
-        Dim proc As New Process
         Process.Start("http://resume.programmer-site.example")
     End Sub
 
@@ -23,7 +22,6 @@ Public Class frmAbout
     Private Sub PictureHHS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureHHS.Click
         'Open Page...
         On Error Resume Next
-        Dim proc As New Process
         ' If no browser can be started, the error is ignored and the click does nothing.
         Process.Start("http://www.sponsor-company.example")
     End Sub
@@ -45,7 +43,6 @@ Public Class frmAbout
     Private Sub PictureHHSwith_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureHHSwith.Click
         'open page...
         On Error Resume Next
-        Dim proc As New Process
         Process.Start("http://www.sponsor-company.example")
 
     End Sub
@@ -67,21 +64,18 @@ Public Class frmAbout
     Private Sub LinkLabelTCW_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabelTCW.Click
         'Open programmer's webpage...
         On Error Resume Next
-        Dim proc As New Process
         Process.Start("http://resume.programmer-site.example")
     End Sub
 
     Private Sub LinkLabelZedGraph_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelZedGraph.LinkClicked
         'Open ZedGraph Webpage on Source Forge...
         On Error Resume Next
-        Dim proc As New Process
         Process.Start("http://sourceforge.net/projects/zedgraph/")
     End Sub
 
     Private Sub LinkLabelDrFox_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelDrFox.LinkClicked
         'Open UCSD model author's webpage...
         On Error Resume Next
-        Dim proc As New Process
         Process.Start("http://structures.university.example/faculty_profile?fmp_recid=283#top")
     End Sub
 
