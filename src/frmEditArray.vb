@@ -34,8 +34,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numEvsP
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = maEditArray1(iLoop)
+                    rowCurrent.Item(1) = maEditArray2(iLoop)
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "e"
@@ -47,8 +47,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numEvsK
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = maEditArray1(iLoop)
+                    rowCurrent.Item(1) = maEditArray2(iLoop)
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "e"
@@ -60,8 +60,8 @@ Public Class frmEditArray
                 For iLoop = 1 To gcInput.numHvsE
                     ' Update DataSet object.
                     rowCurrent = DataSetArray.Tables(0).NewRow
-                    rowCurrent.Item(0) = CDbl(maEditArray1(iLoop))
-                    rowCurrent.Item(1) = CDbl(maEditArray2(iLoop))
+                    rowCurrent.Item(0) = maEditArray1(iLoop)
+                    rowCurrent.Item(1) = maEditArray2(iLoop)
                     DataSetArray.Tables(0).Rows.Add(rowCurrent)
                 Next
                 DataGridView1.Columns(0).HeaderText = "h"
@@ -104,7 +104,7 @@ Public Class frmEditArray
         ' 1.2, 1.0 becomes 1.2, 1.0, 0.8.
         DataSetArray.Tables(0).DefaultView.Sort = "Column1 DESC"
 
-        ' Copy sorted data set rows to gc.input arrays.
+        ' Copy sorted data set rows to gcInput arrays.
         Dim rowCurrent As DataRowView
         Dim iCount As Int32 = 0
         ' The arrays are not resized, so every row copied here must fit within their bounds.
